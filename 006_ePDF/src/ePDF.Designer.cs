@@ -82,6 +82,7 @@ namespace ePDF
 			ePContextMenuStrip.SuspendLayout();
 			((ISupportInitialize)this).BeginInit();
 			SuspendLayout();
+			ePDFViewer.ContextMenuStrip = ePContextMenuStrip;
 			ePDFViewer.Dock = DockStyle.Fill;
 			ePDFViewer.Font = new Font("Tahoma", 8.25f, FontStyle.Regular, GraphicsUnit.Point, 0);
 			ePDFViewer.Location = new Point(0, 38);
@@ -354,18 +355,22 @@ namespace ePDF
 
 		private void ePRotate0_Click(object sender, EventArgs e)
 		{
+			ePDFViewer.Rotate(RotationAngle.Degrees0);
 		}
 
 		private void ePRotate90_Click(object sender, EventArgs e)
 		{
+			ePDFViewer.Rotate(RotationAngle.Degrees90);
 		}
 
 		private void ePRotate180_Click(object sender, EventArgs e)
 		{
+			ePDFViewer.Rotate(RotationAngle.Degrees180);
 		}
 
 		private void ePRotate270_Click(object sender, EventArgs e)
 		{
+			ePDFViewer.Rotate(RotationAngle.Degrees270);
 		}
 	}
 }
