@@ -45,6 +45,15 @@ Public NotInheritable Class eWebWindowRegistryUpdate
         IE11Edge = 11001
     End Enum
     Public Shared Sub SetBrowserEmulation(Root As RegistryRoot, Emulation As BrowserEmulation)
+        Using Key = Root.Root
+            Dim KeyEmulation = Key.OpenSubKey(BrowserEmulationKey, True)
+            If KeyEmulation Is Nothing Then
+                KeyEmulation = Key.CreateSubKey(BrowserEmulationKey, RegistryKeyPermissionCheck.ReadWriteSubTree)
+            End If
+            Using KeyEmulation
+                KeyEmulation.SetValue(Process.GetCurrentProcess().ProcessName & ".exe", CInt(Emulation), RegistryValueKind.DWord)
+            End Using
+        End Using
     End Sub
 
     Public Shared Sub SetActiveXObjectCaching(Root As RegistryRoot, Enabled As Boolean)
