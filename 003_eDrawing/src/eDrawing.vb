@@ -24,6 +24,7 @@ Public Class eDrawing
 
         Me.Controls.Add(eDDrawingPad)
         eDDrawingPad.Dock = DockStyle.Fill
+        eDDrawingPad.eDKBarTop.ButtonSpecs.Add(eDAboutB)
 
         ' Only the first command line argument is read; without one, no drawing is created here.
         If My.Application.CommandLineArgs.Count > 0 Then

@@ -32,7 +32,7 @@ Module eDrawingGlobals
     Public eDrawingGuest As String
     Public eDrawingAutoLogIn As String
     Public eDrawingVersionNo As String = "1.0.0.4"
-    Public eDrawingVersionDate As Date = Date.Parse("15-11-2019")
+    Public eDrawingVersionDate As Date = Date.ParseExact("15-11-2019", "dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture)
 
     '   eDrawing Settings
     Public eDrawingMinimisedState As String

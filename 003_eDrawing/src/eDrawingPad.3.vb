@@ -15,7 +15,7 @@ Partial Public Class eDrawingPad
         ' panel's final dimensions.
         Call eDPanelDRGPAD_Resize(sender, e)
     End Sub
-    Private Sub Me_Disposed(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Me_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         ' Me.Tag decides the close outcome: "*" asks the user, and the answer becomes "Close
         ' Without Saving" or "Wait for Saving"; "Data Modified" becomes "Modified"; anything else
         ' becomes "Not Modified". The engine objects are deleted afterwards in every case.
@@ -472,7 +472,46 @@ Partial Public Class eDrawingPad
         End If
     End Sub
     Private Sub eDKMOsnap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKMOsnap.Click
-
+        eDmObjectSnapCM.Show()
+    End Sub
+    Private Sub AllPointTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllPointTM.Click
+        PropPutInt(eDBWind, 360, 1023)
+    End Sub
+    Private Sub SnapToNodeTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToNodeTM.Click
+        PropPutInt(eDBWind, 360, 1)
+    End Sub
+    Private Sub SnapToEndPointsTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToEndPointsTM.Click
+        PropPutInt(eDBWind, 360, 2)
+    End Sub
+    Private Sub SnapToMiddlePointTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToMiddlePointTM.Click
+        PropPutInt(eDBWind, 360, 4)
+    End Sub
+    Private Sub SnapToCenterPointTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToCenterPointTM.Click
+        PropPutInt(eDBWind, 360, 8)
+    End Sub
+    Private Sub SnapToNearerTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToNearerTM.Click
+        PropPutInt(eDBWind, 360, 16)
+    End Sub
+    Private Sub SnapToInterSectionTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToInterSectionTM.Click
+        PropPutInt(eDBWind, 360, 32)
+    End Sub
+    Private Sub SnapToPerpendicularTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToPerpendicularTM.Click
+        PropPutInt(eDBWind, 360, 64)
+    End Sub
+    Private Sub SnapToTangentTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToTangentTM.Click
+        PropPutInt(eDBWind, 360, 128)
+    End Sub
+    Private Sub SnapToQuadrantTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToQuadrantTM.Click
+        PropPutInt(eDBWind, 360, 256)
+    End Sub
+    Private Sub SnapToInsertionTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnapToInsertionTM.Click
+        PropPutInt(eDBWind, 360, 512)
+    End Sub
+    Private Sub CancelSnapTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelSnapTM.Click
+        PropPutInt(eDBWind, 360, 0)
+    End Sub
+    Private Sub SettingTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingTM.Click
+        WndExeCommand(eDBWind, 102, 0)
     End Sub
 
     Private Sub eDKMPolarTrack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKMPolarTrack.Click
@@ -624,11 +663,47 @@ Partial Public Class eDrawingPad
     Private Sub StartEndDirectionTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartEndDirectionTM.Click
         WndExeCommand(eDBWind, 210, 6)
     End Sub
+    Private Sub StartEndRadiusTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartEndRadiusTM.Click
+        WndExeCommand(eDBWind, 210, 7)
+    End Sub
+    Private Sub CenterStartEndTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CenterStartEndTM.Click
+        WndExeCommand(eDBWind, 210, 8)
+    End Sub
+    Private Sub CenterStartAngleTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CenterStartAngleTM.Click
+        WndExeCommand(eDBWind, 210, 9)
+    End Sub
+    Private Sub CenterStartLengthTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CenterStartLengthTM.Click
+        WndExeCommand(eDBWind, 210, 10)
+    End Sub
+    Private Sub ContinuousTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContinuousTM.Click
+        WndExeCommand(eDBWind, 210, 11)
+    End Sub
     Private Sub eDKMOrderObject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmOrderObject.Click
         eDmOrderObjectCM.Show()
     End Sub
+    Private Sub FrontTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrontTM.Click
+        WndExeCommand(eDBWind, 316, 1)
+    End Sub
+    Private Sub BackTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackTM.Click
+        WndExeCommand(eDBWind, 316, 2)
+    End Sub
+    Private Sub AboveTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboveTM.Click
+        WndExeCommand(eDBWind, 316, 3)
+    End Sub
+    Private Sub UnderTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnderTM.Click
+        WndExeCommand(eDBWind, 316, 4)
+    End Sub
     Private Sub eDKMRectangle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmRectangle.Click
         eDmRectangleCM.Show()
+    End Sub
+    Private Sub PointRect2TM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PointRect2TM.Click
+        WndExeCommand(eDBWind, 208, 1)
+    End Sub
+    Private Sub PointRect3TM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PointRect3TM.Click
+        WndExeCommand(eDBWind, 208, 2)
+    End Sub
+    Private Sub CenterSizeAngleTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CenterSizeAngleTM.Click
+        WndExeCommand(eDBWind, 208, 3)
     End Sub
     Private Sub eDKMPoint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmPoint.Click
         WndExeCommand(eDBWind, 201, 0)

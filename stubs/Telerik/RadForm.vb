@@ -35,14 +35,19 @@ Namespace Telerik.WinControls.UI
             Controls.Add(FormElement.TitleBar)
         End Sub
 
-        ' The strip docks first, above the form's own docked controls; the others move below it.
+        ' The strip docks first, above the form's own docked controls, also those added later.
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If FormElement IsNot Nothing Then FormElement.TitleBar.SendToBack()
+        End Sub
+
+        ' The controls placed by position move below the strip.
         Protected Overrides Sub OnLoad(e As EventArgs)
             Dim bar As Control = FormElement.TitleBar
             For Each c As Control In Controls
                 If c IsNot bar AndAlso c.Dock = DockStyle.None Then c.Top += bar.Height
             Next
             ClientSize = New Size(ClientSize.Width, ClientSize.Height + bar.Height)
-            bar.SendToBack()
             MyBase.OnLoad(e)
         End Sub
 
