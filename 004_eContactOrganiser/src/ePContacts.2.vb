@@ -104,8 +104,9 @@ Partial Public Class ePContacts
         BrandsDGV.DataSource = ePBrandsTable
     End Sub
     Private Sub Me_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing this form ends the whole application, including any other open forms.
-        Application.Exit()
+        ' Closing this form ends the whole application, including any other open forms. Mono's
+        ' Application.Exit closes this form again without the guard .NET has, so not from there.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
     Private Sub eP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ZipT.KeyPress, Mobile2T.KeyPress, Mobile1T.KeyPress, FaxT.KeyPress, Phone1T.KeyPress, ZipTT.KeyPress
         ' Only backspace (8) and the digits 0 to 9 (48 to 57) get through; for example, "+" (43)

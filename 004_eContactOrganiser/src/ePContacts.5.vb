@@ -5,7 +5,7 @@ Partial Public Class ePContacts
 
     Private Sub UpdateDataBase()
         ' When the database file is absent, nothing is written and the grid is left unchanged.
-        If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\eContactOrganiser.eCOdb") Then
+        If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\ePContacts.ePDB") Then
             eOMsgBoxOk("Essential Files Are Missing", MessageBoxIcon.Error, "ePContacts.ePdb : Contact Software Administrater OR Reinstall Software")
             Exit Sub
         End If
