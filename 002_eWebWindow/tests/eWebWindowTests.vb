@@ -113,7 +113,7 @@ Public Class eWebWindowTests
 
     <Fact>
     Public Sub OpeningASiteAddsASelectedTabWithItsOwnBrowser()
-        Using form = Start("EXAMPLE CORP;" & LongSite, "NEWS;http://news.example.com")
+        Using form = Start("EXAMPLE CORP;" & LongSite, "NEWS;http://news.example")
             Fire(Tile(form, "EXAMPLE CORP"), "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
             Dim first = form.eWTabControl.SelectedPage
             Assert.Equal("http://www.examplecorp.ex...", first.Text)
@@ -122,7 +122,7 @@ Public Class eWebWindowTests
             Fire(Tile(form, "NEWS"), "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
             form.eWOpenCM.PerformClick()
             Dim second = form.eWTabControl.SelectedPage
-            Assert.Equal("http://news.example.com...", second.Text)
+            Assert.Equal("http://news.example...", second.Text)
             Assert.NotSame(Browser(first), Browser(second))
             Assert.Equal(3, form.eWTabControl.Pages.Count())
         End Using
@@ -172,14 +172,14 @@ Public Class eWebWindowTests
 
     <Fact>
     Public Sub SaveListWritesEveryTileAfterYesOnly()
-        Using form = Start("EXAMPLE CORP;" & LongSite, "NEWS;http://news.example.com")
+        Using form = Start("EXAMPLE CORP;" & LongSite, "NEWS;http://news.example")
             File.WriteAllText(ListFile, "OTHER;http://other.example")
             Answer("eONo")
             form.eWListSaveCM.PerformClick()
             Assert.Equal("OTHER;http://other.example", File.ReadAllText(ListFile))
             Dim shown = Answer("eOYes", "eOOK")
             form.eWListSaveCM.PerformClick()
-            Assert.Equal({"EXAMPLE CORP;" & LongSite, "NEWS;http://news.example.com"}, File.ReadAllLines(ListFile))
+            Assert.Equal({"EXAMPLE CORP;" & LongSite, "NEWS;http://news.example"}, File.ReadAllLines(ListFile))
             Assert.Equal("Data Saved", shown(2))
         End Using
     End Sub
