@@ -52,5 +52,6 @@ Public Class eDrawing
     End Sub
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Me.Controls.Remove(eDDrawingPad)
+        eDDrawingPad.Dispose()
     End Sub
 End Class

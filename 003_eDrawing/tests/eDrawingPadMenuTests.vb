@@ -54,16 +54,17 @@ Public Class eDrawingPadMenuTests
     End Sub
 
     <Fact>
-    Public Sub DisposingThePadAsksWhenModifiedAndReleasesTheEngine()
+    Public Sub ClosingTheWindowAsksWhenModifiedAndReleasesTheEngine()
         Dim shown As New List(Of String)
         For Each reply In {"Yes", "No", Nothing}
-            Dim pad = PadOf(StartMain())
+            Dim main = StartMain()
+            Dim pad = PadOf(main)
             Dim engineHandles = {pad.eDBProp, pad.eDBWind, pad.eDBDraw}
             If reply IsNot Nothing Then
                 ClickSpec(pad, pad.eDKmLine)
                 Answer(TaskButton(reply, shown))
             End If
-            pad.Dispose()
+            main.Close()
             Assert.Equal(If(reply = "Yes", "Close Without Saving", If(reply = "No", "Wait for Saving", "Not Modified")), pad.Tag)
             Assert.All(engineHandles, Sub(h) Assert.Null(Lcad.ObjectKind(h)))
             Assert.False(Lcad.IsInitialized)

@@ -10,7 +10,10 @@ Module eDrawingTestKit
     ''' <summary>The program's main form (My.Forms.eDrawing), started afresh with these command line arguments.</summary>
     Function StartMain(ParamArray args As String()) As Global.eDrawing.eDrawing
         Dim forms = Global.eDrawing.My.MyProject.Forms
-        If lastMain IsNot Nothing Then lastMain.Close()
+        If lastMain IsNot Nothing AndAlso Not lastMain.IsDisposed Then
+            PadOf(lastMain).Tag = ""  ' the test's drawing is dropped unasked
+            lastMain.Close()
+        End If
         GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).
             SetValue(Global.eDrawing.My.MyProject.Application, New ReadOnlyCollection(Of String)(args))
         Dim main = forms.eDrawing
