@@ -24,7 +24,7 @@ Public Module dalsaTraGlobal
 
     Private Function eOMsgBox(ByVal eOMessage As String, ByVal eOIcon As MessageBoxIcon, ByVal eODetails As String, ByVal ParamArray eOButtons() As DialogResult) As DialogResult
         Using eOBox As New Form With {.Text = "dalsaTra", .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterScreen,
-                                      .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False, .AutoSize = True, .Padding = New Padding(10)}
+                                      .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Padding = New Padding(10)}
             Dim eOPanel As New TableLayoutPanel With {.ColumnCount = 2, .AutoSize = True, .Dock = DockStyle.Fill}
             Dim eOIconBox As New PictureBox With {.Name = "eOIcon", .Size = New Drawing.Size(32, 32), .SizeMode = PictureBoxSizeMode.StretchImage}
             Select Case eOIcon
@@ -37,7 +37,7 @@ Public Module dalsaTraGlobal
             eOPanel.SetRowSpan(eOIconBox, 2)
             eOPanel.Controls.Add(New Label With {.Name = "eOMessage", .Text = eOMessage, .AutoSize = True, .Font = New Drawing.Font(eOBox.Font, Drawing.FontStyle.Bold)}, 1, 0)
             eOPanel.Controls.Add(New Label With {.Name = "eODetails", .Text = eODetails, .AutoSize = True}, 1, 1)
-            Dim eOButtonBar As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.RightToLeft, .Dock = DockStyle.Fill}
+            Dim eOButtonBar As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.RightToLeft, .WrapContents = False, .Dock = DockStyle.Fill}
             For Each eOResult As DialogResult In eOButtons.Reverse()
                 eOButtonBar.Controls.Add(New Button With {.Name = "eO" & eOResult.ToString, .Text = eOResult.ToString, .DialogResult = eOResult})
             Next
