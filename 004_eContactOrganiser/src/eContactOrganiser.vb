@@ -29,12 +29,21 @@ Module eContactOrganiser
     ''' <summary>
     ''' True when another copy of this program is running. Mono gives this process the program's
     ''' own name but names other Mono programs after the runtime (mono-sgen), so those are told
-    ''' apart by the program file in their command line.
+    ''' apart by the program file in their command line. A process that ends during the scan is
+    ''' no other copy.
     ''' </summary>
     Public Function eCOInstanceCheck() As Boolean
         Dim eCOName As String = Process.GetCurrentProcess.ProcessName
-        Return Process.GetProcesses.Count(Function(eCOP) eCOP.ProcessName = eCOName OrElse
-                                              (eCOP.ProcessName.StartsWith("mono") AndAlso eCOCommandLine(eCOP.Id).Any(Function(eCOA) Path.GetFileNameWithoutExtension(eCOA) = eCOName))) > 1
+        Return Process.GetProcesses.Count(Function(eCOP) eCOProcessName(eCOP) = eCOName OrElse
+                                              (eCOProcessName(eCOP).StartsWith("mono") AndAlso eCOCommandLine(eCOP.Id).Any(Function(eCOA) Path.GetFileNameWithoutExtension(eCOA) = eCOName))) > 1
+    End Function
+
+    Private Function eCOProcessName(eCOProcess As Process) As String
+        Try
+            Return eCOProcess.ProcessName
+        Catch ex As InvalidOperationException
+            Return ""
+        End Try
     End Function
 
     Private Function eCOCommandLine(eCOProcessId As Integer) As String()

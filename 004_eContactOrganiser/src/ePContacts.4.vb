@@ -78,6 +78,7 @@ Partial Public Class ePContacts
     Private Sub ePCancelB_Click(sender As Object, e As EventArgs) Handles ePCancelB.Click
         ' Disable Data Input Controls
         GroupTT.Enabled = False
+        ePISDataAdd = False
         ePISDataChange = False
         ePNewB.Enabled = True
         ePChangeB.Enabled = True

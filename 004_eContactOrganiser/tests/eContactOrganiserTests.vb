@@ -110,12 +110,17 @@ Public Class eContactOrganiserTests
         eTimer.Start()
     End Sub
 
+    ' The grid shows only the columns that the form's load leaves visible.
+    Private Shared Sub AssertShownColumns(f As ePContacts)
+        Dim visible = f.ePDataGrid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.Name)
+        Assert.Equal({"Group", "Name", "Email-1", "Phone-1", "Mobile-1", "Products", "Brands", "Database Owner"}, visible)
+    End Sub
+
     <Fact>
     Public Sub StartShowsContactsDetailsAndPickLists()
         Dim f = Start()
         Assert.Equal(3, f.ePDataGrid.Rows.Count)
-        Dim visible = f.ePDataGrid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.Name)
-        Assert.Equal({"Group", "Name", "Email-1", "Phone-1", "Mobile-1", "Products", "Brands", "Database Owner"}, visible)
+        AssertShownColumns(f)
         Assert.Equal("Asha Mehta", f.NameT.Text)
         Assert.Equal("Ahmedabad", f.CityT.Text)
         Assert.Equal("asha@example.com", f.Email1T.Text)
@@ -183,6 +188,7 @@ Public Class eContactOrganiserTests
         search.Text = "Sura"
         Assert.Equal(1, f.ePDataGrid.Rows.Count)
         Assert.Equal("Ravi Shah", f.NameT.Text)
+        AssertShownColumns(f)
         search.Text = "aquaflow"
         Assert.Equal(2, f.ePDataGrid.Rows.Count)
         search.Text = "98000000"
@@ -226,6 +232,7 @@ Public Class eContactOrganiserTests
         Assert.Equal(Date.Today, row("Modified"))
         Assert.Equal(New Date(2024, 1, 15), row("Created"))
         Assert.Equal(3, Query("SELECT * FROM ePContacts").Rows.Count)
+        AssertShownColumns(f)
     End Sub
 
     <Fact>
@@ -239,6 +246,11 @@ Public Class eContactOrganiserTests
         Assert.False(f.ePSaveB.Enabled)
         Assert.True(f.ePNewB.Enabled)
         Assert.Equal(3, Query("SELECT * FROM ePContacts").Rows.Count)
+        ' Cancel ends the New, so a later Change saves over the contact.
+        Click("ePChangeB")
+        f.NameT.Text = "Asha M. Mehta"
+        Click("ePSaveB")
+        Assert.Equal({"Asha M. Mehta", "Ravi Shah", "Meera Iyer"}, Query("SELECT Name FROM ePContacts ORDER BY ID").AsEnumerable.Select(Function(r) r(0)))
     End Sub
 
     <Fact>

@@ -1,6 +1,8 @@
 ' Stand-in for DevComponents DotNetBar DataGridViewX: a DataGridView. Mono's grid makes no column
 ' for a byte-array (picture) field when it generates columns from its data source; .NET makes an
 ' image column there, in field order, and so does this grid after each change of data source.
+' Mono also makes the bound columns anew on each change, where .NET keeps each column that the
+' new source still has, with its Visible setting: this grid keeps that setting by column name.
 Imports System.Windows.Forms
 
 Namespace DevComponents.DotNetBar.Controls
@@ -8,6 +10,12 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits DataGridView
 
         Private Shared ReadOnly ePictureColumnTag As New Object
+        Private ReadOnly eRemovedVisible As New Dictionary(Of String, Boolean)
+
+        Protected Overrides Sub OnColumnRemoved(e As DataGridViewColumnEventArgs)
+            eRemovedVisible(e.Column.Name) = e.Column.Visible
+            MyBase.OnColumnRemoved(e)
+        End Sub
 
         Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
             MyBase.OnDataSourceChanged(e)
@@ -25,6 +33,10 @@ Namespace DevComponents.DotNetBar.Controls
                     End If
                 Next
             End If
+            For Each kept In Columns.OfType(Of DataGridViewColumn).Where(Function(c) eRemovedVisible.ContainsKey(c.Name))
+                kept.Visible = eRemovedVisible(kept.Name)
+            Next
+            eRemovedVisible.Clear()
         End Sub
 
         ' Mono's image cell cannot show an empty (DBNull) field: it shows a blank picture instead.
