@@ -8,6 +8,10 @@ Public Class dalsaTraAbout
 
     'Form Closing Event
     Private Sub eOAbout_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' However the form closes (Escape, the close button, Alt+F4), the owner is enabled again.
+        If Me.Owner IsNot Nothing Then
+            Me.Owner.Enabled = True
+        End If
         Me.Dispose()
     End Sub
 
@@ -24,8 +28,7 @@ Public Class dalsaTraAbout
     Private Sub eOAbout_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles MyBase.KeyPress
         ' Close the form when Esape key is pressed
         If e.KeyChar = Microsoft.VisualBasic.ChrW(27) Then
-            ' Re-enable the owner before Close; Escape is the only path here that turns it back
-            ' on.
+            ' Re-enable the owner before Close.
             If Me.Owner IsNot Nothing Then
                 Me.Owner.Enabled = True
             End If

@@ -695,6 +695,8 @@ Module eDrawingGlobals
         eDStringFMT.Alignment = StringAlignment.Center
         eDStringFMT.LineAlignment = StringAlignment.Center
         e.Graphics.DrawString(eDStrRowNumber, eDFont, SystemBrushes.ControlText, eDRowHeaderRectangle, eDStringFMT)
+        eDFont.Dispose()
+        eDStringFMT.Dispose()
     End Sub
 
     ''' <summary>
@@ -735,7 +737,7 @@ Module eDrawingGlobals
 
     ''' <summary>
     ''' Pass the extension without its dot. The match is exact and case-sensitive. Returns the key's
-    ''' default value, or "" when the key is missing or its value is empty.
+    ''' default value, or "" when the key is missing or its default value is empty or absent.
     ''' </summary>
     Public Function eDrawingFileExtensionRegistryCheck(eDfileExtension As String) As String
         Dim eDFileExtensionT As String = ""
@@ -749,7 +751,7 @@ Module eDrawingGlobals
 
             If String.IsNullOrEmpty(eDAcsSubKey) Then Continue For
             If eDAcsSubKey.CompareTo("." & eDfileExtension) = 0 Then
-                If Not (Registry.ClassesRoot.OpenSubKey(eDAcsSubKey).GetValue("").ToString.Length = 0) Then
+                If Not (Registry.ClassesRoot.OpenSubKey(eDAcsSubKey).GetValue("", "").ToString.Length = 0) Then
                     If eDFileExtensionT.Length = 0 Then
 
                         eDFileExtensionT = Registry.ClassesRoot.OpenSubKey(eDAcsSubKey).GetValue("").ToString

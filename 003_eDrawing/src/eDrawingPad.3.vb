@@ -234,9 +234,9 @@ Partial Public Class eDrawingPad
     End Sub
 
     Sub eDProcEventBlockDelete(ByVal eDEvent As Integer)
-        ' The window handle from the event replaces the shared eDBWind, so every later command,
-        ' resize and teardown call works on the window that raised this event.
-        eDBWind = PropGetHandle(eDEvent, 12004)                ' Window
+        ' The event's handle is kept apart from the shared eDBWind, so later commands, resize and
+        ' teardown still work on the pad's own window.
+        Dim eDWind As IntPtr = PropGetHandle(eDEvent, 12004)                ' Window
         eDBBlock = PropGetHandle(eDEvent, 12007)               ' Block
         ' The name is stored in the shared eDDeletedBlockName before the event is raised, because
         ' eDDeletedBlock carries no arguments and handlers must read the name from there.
@@ -255,8 +255,10 @@ Partial Public Class eDrawingPad
                                 MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry",
                                 "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing,
                                 MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes) Then
-                ' eDKmSave_Click leaves Me.Tag alone, so the caller resets it to "" here.
+                ' eDKmSave_Click leaves Me.Tag alone, so the caller resets it to "" here; a cancelled
+                ' save dialog (no path in eDOpenDlg.Tag) keeps the drawing, its mark and stops here.
                 Call eDKmSave_Click(sender, e)
+                If (CStr(My.Forms.eDrawing.eDOpenDlg.Tag) = "") Then Exit Sub
                 Me.Tag = ""
             End If
         End If
@@ -282,6 +284,7 @@ Partial Public Class eDrawingPad
                                 "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing,
                                 MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes) Then
                 Call eDKmSave_Click(sender, e)
+                If (CStr(My.Forms.eDrawing.eDOpenDlg.Tag) = "") Then Exit Sub
                 Me.Tag = ""
             End If
         End If
@@ -296,6 +299,7 @@ Partial Public Class eDrawingPad
                                 "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing,
                                 MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes) Then
                 Call eDKmSave_Click(sender, e)
+                If (CStr(My.Forms.eDrawing.eDOpenDlg.Tag) = "") Then Exit Sub
                 Me.Tag = ""
             End If
         End If

@@ -107,6 +107,28 @@ Public Class eDrawingPadTests
         Assert.Equal("", pad.Tag)
         ClickSpec(pad, pad.eDKmNew)
         Assert.Equal(6, shown.Count)
+
+        ' Yes with the save dialog cancelled keeps the drawing and its modified mark.
+        ClickSpec(pad, pad.eDKmLine)
+        Answer(TaskButton("Yes", shown), FileAnswer(Nothing))
+        ClickSpec(pad, pad.eDKmNew)
+        Assert.Equal({"202,0"}, Entities(pad))
+        Assert.Equal("*", pad.Tag)
+    End Sub
+
+    <Fact>
+    Public Sub BlockDeleteEventGivesTheNameAndKeepsThePadsWindow()
+        Dim pad = PadOf(StartMain())
+        Dim wind = pad.eDBWind, deleted As String = Nothing
+        AddHandler pad.eDDeletedBlock, Sub() deleted = pad.eDDeletedBlockName
+        ' An event from the engine: its view handle (12004) and the deleted block (12007).
+        Dim ev = Lcad.CreateProps(IntPtr.Zero), block = Lcad.CreateProps(IntPtr.Zero)
+        Lcad.PropPutStr(block, 5531, "MOTOR-01")
+        Lcad.PropPutHandle(ev, 12004, Lcad.CreateWindow(IntPtr.Zero, 0))
+        Lcad.PropPutHandle(ev, 12007, block)
+        pad.eDProcEventBlockDelete(ev.ToInt32())
+        Assert.Equal("MOTOR-01", deleted)
+        Assert.Equal(wind, pad.eDBWind)
     End Sub
 
     <Fact>
