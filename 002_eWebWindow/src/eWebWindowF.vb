@@ -48,7 +48,8 @@ Public Class eWebWindowF
         End If
     End Sub
     Private Sub eWTabControl_KeyPress(sender As Object, e As KeyPressEventArgs) Handles eWTabControl.KeyPress
-        If Asc(e.KeyChar) = 17 And Asc(e.KeyChar) = Asc("W") Then
+        ' Ctrl+W comes as the one character 23.
+        If Asc(e.KeyChar) = 23 Then
             MsgBox("w")
         End If
     End Sub
@@ -123,13 +124,18 @@ Public Class eWebWindowF
     ''' </summary>
     Private Function eWFavicon(ByVal eWString As String) As Icon
         Try
-            ' The favicon is requested by appending "/favicon.ico" to the whole string passed in.
+            ' The favicon is requested by appending "/favicon.ico" to the whole string passed in; an
+            ' address without a scheme, as in the list's sample, is taken as http.
+            If Not eWString.Contains("://") Then eWString = "http://" & eWString
             Dim eWRequest As Net.WebRequest = Net.WebRequest.Create(eWString & "/favicon.ico")
-            Dim eWresponse As Net.WebResponse = eWRequest.GetResponse()
-            Dim eWStream As IO.Stream = eWresponse.GetResponseStream()
-            Dim eWfaviconBitmap As New Bitmap(Image.FromStream(eWStream))
-            Dim eWReturnValue As Icon = Icon.FromHandle(eWfaviconBitmap.GetHicon())
-            Return eWReturnValue
+            ' The response, with its stream and connection, and the bitmap are released on return.
+            Using eWresponse As Net.WebResponse = eWRequest.GetResponse()
+                Dim eWStream As IO.Stream = eWresponse.GetResponseStream()
+                Using eWfaviconBitmap As New Bitmap(Image.FromStream(eWStream))
+                    Dim eWReturnValue As Icon = Icon.FromHandle(eWfaviconBitmap.GetHicon())
+                    Return eWReturnValue
+                End Using
+            End Using
         Catch ex As Exception
             Return Nothing
         End Try

@@ -143,6 +143,38 @@ Public Class eWebWindowTests
     End Sub
 
     <Fact>
+    Public Sub AnOpenedSiteShowsItsFaviconOnItsTab()
+        ' A site on this machine whose /favicon.ico is a 16x16 picture.
+        Dim icon As New MemoryStream
+        Using bmp As New Drawing.Bitmap(16, 16)
+            bmp.Save(icon, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim listener As New Net.HttpListener, site = "http://127.0.0.1:" & New Random().Next(20000, 40000)
+        listener.Prefixes.Add(site & "/")
+        listener.Start()
+        Dim server As New Threading.Thread(
+            Sub()
+                Try
+                    Do
+                        Dim context = listener.GetContext()
+                        context.Response.OutputStream.Write(icon.ToArray(), 0, CInt(icon.Length))
+                        context.Response.Close()
+                    Loop
+                Catch ex As Exception
+                End Try
+            End Sub) With {.IsBackground = True}
+        server.Start()
+        Try
+            Using form = Start("LOCAL;" & site)
+                form.eWOpenWebSite(site)
+                Assert.Equal(16, form.eWTabControl.SelectedPage.Image.Width)
+            End Using
+        Finally
+            listener.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TabsCloseExceptTheHomeTab()
         Using form = Start("EXAMPLE CORP;" & LongSite)
             form.eWOpenWebSite(LongSite)
