@@ -120,10 +120,13 @@ Partial Public Class ePContacts
             ePSplitContainer.Panel2Collapsed = True
             ' The resource name is prefixed with this form's namespace; if no such resource is
             ' embedded, the stream is Nothing and creating the Icon throws.
+            ' The icon shown until now is released before it is replaced.
+            ePShowFullDataGridB.Icon.Dispose()
             ePShowFullDataGridB.Icon = New Icon(System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(Me.GetType, "Collapse.ico"))
             GroupPanel1.Dock = DockStyle.Fill : ePDataGrid.Dock = DockStyle.Fill
         Else
             ePSplitContainer.Panel2Collapsed = False
+            ePShowFullDataGridB.Icon.Dispose()
             ePShowFullDataGridB.Icon = New Icon(System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(Me.GetType, "Expand.ico"))
             GroupPanel1.Dock = DockStyle.None : ePDataGrid.Dock = DockStyle.None
         End If

@@ -273,6 +273,8 @@ Partial Public Class ePContacts
         Else
             ModifiedT.Text = vbNullString
         End If
+        ' The pictures shown until now are released once the new ones are in place.
+        Dim ePOldPhoto As Image = ePPhotoPB.Image, ePOldVisitingCard As Image = ePVisitingCardPB.Image
         If IsDBNull(ePDataGrid.SelectedRows(0).Cells("Photo").Value) Then
             ePPhotoPB.Image = New Bitmap(System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("eContactOrganiser.Photo.png"))
         Else
@@ -287,6 +289,8 @@ Partial Public Class ePContacts
             ePMemoryStream = New MemoryStream(CType(ePDataGrid.SelectedRows(0).Cells("Visiting Card").Value, Byte()))
             ePVisitingCardPB.Image = System.Drawing.Image.FromStream(ePMemoryStream)
         End If
+        If ePOldPhoto IsNot Nothing Then ePOldPhoto.Dispose()
+        If ePOldVisitingCard IsNot Nothing Then ePOldVisitingCard.Dispose()
 
     End Sub
 

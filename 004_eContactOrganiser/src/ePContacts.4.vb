@@ -380,6 +380,8 @@ Partial Public Class ePContacts
         ' cleared.
         UpdateDataBase()
 
+        ' Kept for the selection at the end, which follows an add.
+        Dim ePWasDataAdd As Boolean = ePISDataAdd
         ePISDataAdd = False
         ePISDataChange = False
 
@@ -422,7 +424,7 @@ Partial Public Class ePContacts
         ePInputValidity = False
 
         ePArrayInitialisation()
-        If ePISDataAdd Then
+        If ePWasDataAdd Then
             ePDataGrid.Rows(0).Selected = True
             ePDataGrid_CellClick(sender, e)
         Else

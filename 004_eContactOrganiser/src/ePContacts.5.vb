@@ -49,7 +49,6 @@ Partial Public Class ePContacts
             Next
             eDObjStringBuilder.Append("</tr>")
 
-            eDObjStringBuilder.Append("<tr>")
             For i = 0 To ePContactsTable.Rows.Count - 1
                 eDObjStringBuilder.Append("<tr>")
                 For k = 0 To ePContactsTable.Columns.Count - 1
@@ -154,10 +153,11 @@ Partial Public Class ePContacts
                 ePDataFrameProductsView.ImportRow(ePDataRowProductsView)
             Next
             ePDataTableView = New DataView(ePDataFrameProductsView)
-            ' Single quotes are doubled so the typed text stays inside the filter literal. For
-            ' example, it's becomes it''s. The surrounding % signs match the text anywhere in the
+            ' Single quotes are doubled so the typed text stays inside the filter literal, and [, ],
+            ' * and % are each wrapped in brackets to match literally. For example, it's becomes
+            ' it''s and 50% becomes 50[%]. The surrounding % signs match the text anywhere in the
             ' name.
-            ePDataTableView.RowFilter = "[Products] Like '%" + ProductsTemp.Text.ToString.Replace("'", "''") + "%'"
+            ePDataTableView.RowFilter = "[Products] Like '%" + System.Text.RegularExpressions.Regex.Replace(ProductsTemp.Text.ToString, "[\[\]*%]", "[$0]").Replace("'", "''") + "%'"
             ProductsDGV.DataSource = ePDataTableView
         End If
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class ePContacts
                 ePDataFrameBrandsView.ImportRow(ePDataRowBrandsView)
             Next
             ePDataTableView = New DataView(ePDataFrameBrandsView)
-            ePDataTableView.RowFilter = "[Brands] Like '%" + BrandsTemp.Text.ToString.Replace("'", "''") + "%'"
+            ePDataTableView.RowFilter = "[Brands] Like '%" + System.Text.RegularExpressions.Regex.Replace(BrandsTemp.Text.ToString, "[\[\]*%]", "[$0]").Replace("'", "''") + "%'"
             BrandsDGV.DataSource = ePDataTableView
         End If
     End Sub

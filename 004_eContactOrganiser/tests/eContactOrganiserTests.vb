@@ -356,6 +356,11 @@ Public Class eContactOrganiserTests
         Assert.True(f.ePProductsFlyPanel.Visible)
         f.ProductsTemp.Text = "mp"
         Assert.Equal({"PUMPS"}, f.ProductsDGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Products").Value))
+        ' Brackets, * and % in the search text are matched as they are.
+        f.ProductsTemp.Text = "m[p"
+        Assert.Equal(0, f.ProductsDGV.Rows.Count)
+        f.BrandsTemp.Text = "a*b%"
+        Assert.Equal(0, f.BrandsDGV.Rows.Count)
         f.ProductsTemp.Text = ""
         Assert.Equal(3, f.ProductsDGV.Rows.Count)
         For Each r As DataGridViewRow In f.ProductsDGV.Rows
