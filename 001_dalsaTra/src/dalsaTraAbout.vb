@@ -26,8 +26,8 @@ Public Class dalsaTraAbout
 
     'Form Keypress Event
     Private Sub eOAbout_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles MyBase.KeyPress
-        ' Close the form when Esape key is pressed
-        If e.KeyChar = Microsoft.VisualBasic.ChrW(27) Then
+        ' Close the form when Escape key is pressed
+        If e.KeyChar = ChrW(Keys.Escape) Then
             ' Re-enable the owner before Close.
             If Me.Owner IsNot Nothing Then
                 Me.Owner.Enabled = True
