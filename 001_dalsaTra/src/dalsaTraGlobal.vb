@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Public Module dalsaTraGlobal
     'Message Box With Ok Button
     Public Sub eOMsgBoxOk(ByVal eOMessage As String, ByVal eOIcon As MessageBoxIcon, ByVal eODetails As String)
