@@ -6,7 +6,7 @@ Imports Telerik.WinControls.Enumerations
 Imports ComponentFactory.Krypton.Toolkit
 
 Public Class eWebWindowF
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub eWebWindowF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Width = Screen.PrimaryScreen.Bounds.Width - 10
         Height = Screen.PrimaryScreen.Bounds.Height - 10
         ' Manual must be set first, or the Location below is ignored.
@@ -53,7 +53,7 @@ Public Class eWebWindowF
             MsgBox("w")
         End If
     End Sub
-    Private Sub eWAddTabB_Click(sender As Object, e As EventArgs) Handles eWAddTabPage.Click
+    Private Sub eWAddTabPage_Click(sender As Object, e As EventArgs) Handles eWAddTabPage.Click
         eWOpenWebSite("FreshPage")
     End Sub
     Private Sub eWTabControl_NewPageRequested(sender As Object, e As EventArgs) Handles eWTabControl.NewPageRequested
@@ -143,7 +143,7 @@ Public Class eWebWindowF
     Private Sub eWOpenInNewWindow(ByVal sender As Object, ByVal e As EventArgs)
         eWOpenWebSite(sender.tag)
     End Sub
-    Private Sub eWAddCM_Click(sender As Object, e As EventArgs) Handles eWListReloadCM.Click
+    Private Sub eWListReloadCM_Click(sender As Object, e As EventArgs) Handles eWListReloadCM.Click
         eWReadFile()
         dalsaTra.dalsaTraGlobal.eOMsgBoxOk("List Reloaded", MessageBoxIcon.Information, "")
     End Sub
