@@ -71,10 +71,10 @@ Public Class eWebWindowF
         If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & eWWebList.SelectedItem.Text & ".ico") Then
             Dim eWicon As Icon = eWFavicon(eWWebList.SelectedItem.Tag)
             If eWicon IsNot Nothing Then
-                Dim eWFileStrean As New IO.FileStream(My.Application.Info.DirectoryPath & "\" & eWWebList.SelectedItem.Text & ".ico",
+                Dim eWFileStream As New IO.FileStream(My.Application.Info.DirectoryPath & "\" & eWWebList.SelectedItem.Text & ".ico",
                                                       IO.FileMode.OpenOrCreate)
-                eWicon.Save(eWFileStrean)
-                eWFileStrean.Close()
+                eWicon.Save(eWFileStream)
+                eWFileStream.Close()
                 eWicon.Dispose()
             End If
         End If
