@@ -132,8 +132,7 @@ Public Class eWebWindowF
             Using eWresponse As Net.WebResponse = eWRequest.GetResponse()
                 Dim eWStream As IO.Stream = eWresponse.GetResponseStream()
                 Using eWfaviconBitmap As New Bitmap(Image.FromStream(eWStream))
-                    Dim eWReturnValue As Icon = Icon.FromHandle(eWfaviconBitmap.GetHicon())
-                    Return eWReturnValue
+                    Return Icon.FromHandle(eWfaviconBitmap.GetHicon())
                 End Using
             End Using
         Catch ex As Exception
