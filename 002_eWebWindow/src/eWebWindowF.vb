@@ -162,22 +162,22 @@ Public Class eWebWindowF
             If eWLineText Is Nothing Then
                 Exit While
             End If
-            Dim eWList As New ListViewDataItem
-            eWList.Text = eWBeforeString(eWLineText, ";")
+            Dim eWListItem As New ListViewDataItem
+            eWListItem.Text = eWBeforeString(eWLineText, ";")
             ' Text is everything before the first ";" and Tag everything after the last. For
             ' "A;B;C" that gives Text "A" and Tag "C". A line with no ";" gives an empty Text and
             ' an empty Tag.
-            eWList.Tag = eWAfterString(eWLineText, ";")
-            eWList.TextImageRelation = TextImageRelation.ImageAboveText
-            eWList.ImageAlignment = ContentAlignment.MiddleCenter
-            eWList.TextAlignment = ContentAlignment.BottomCenter
-            If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & eWList.Text & ".ico") Then
-                eWList.Image = My.Resources.eWebWindow48.ToBitmap
+            eWListItem.Tag = eWAfterString(eWLineText, ";")
+            eWListItem.TextImageRelation = TextImageRelation.ImageAboveText
+            eWListItem.ImageAlignment = ContentAlignment.MiddleCenter
+            eWListItem.TextAlignment = ContentAlignment.BottomCenter
+            If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & eWListItem.Text & ".ico") Then
+                eWListItem.Image = My.Resources.eWebWindow48.ToBitmap
             Else
-                eWList.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\" & eWList.Text & ".ico")
+                eWListItem.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\" & eWListItem.Text & ".ico")
             End If
 
-            eWWebList.Items.Add(eWList)
+            eWWebList.Items.Add(eWListItem)
         End While
 
         eWFileStream.Close()
@@ -192,11 +192,11 @@ Public Class eWebWindowF
         End If
 
         Dim eWFileStream As New IO.StreamWriter(My.Application.Info.DirectoryPath & "\eWWebPages.txt")
-        For Each eWlist As ListViewDataItem In eWWebList.Items
+        For Each eWListItem As ListViewDataItem In eWWebList.Items
             ' Each line is written as Text;Tag, the same form eWReadFile splits. Text is taken
             ' before the first ";" and Tag after the last, so neither can hold a ";" and the file
             ' reads back unchanged.
-            eWFileStream.Write(eWlist.Text & ";" & eWlist.Tag & vbNewLine)
+            eWFileStream.Write(eWListItem.Text & ";" & eWListItem.Tag & vbNewLine)
         Next
         eWFileStream.Close()
 
@@ -213,16 +213,16 @@ Public Class eWebWindowF
             Exit Sub
         End If
 
-        Dim eWList As New ListViewDataItem
-        eWList.Text = eWBeforeString(eWUserInput, ";")
-        eWList.Tag = eWAfterString(eWUserInput, ";")
-        eWList.TextImageRelation = TextImageRelation.ImageAboveText
-        eWList.ImageAlignment = ContentAlignment.MiddleCenter
-        eWList.TextAlignment = ContentAlignment.BottomCenter
+        Dim eWListItem As New ListViewDataItem
+        eWListItem.Text = eWBeforeString(eWUserInput, ";")
+        eWListItem.Tag = eWAfterString(eWUserInput, ";")
+        eWListItem.TextImageRelation = TextImageRelation.ImageAboveText
+        eWListItem.ImageAlignment = ContentAlignment.MiddleCenter
+        eWListItem.TextAlignment = ContentAlignment.BottomCenter
         ' New items get the 24 px icon. After a save and reload they show the 48 px icon or a
         ' cached site icon instead.
-        eWList.Image = My.Resources.eWebWindow24.ToBitmap
-        eWWebList.Items.Add(eWList)
+        eWListItem.Image = My.Resources.eWebWindow24.ToBitmap
+        eWWebList.Items.Add(eWListItem)
 
 
     End Sub
