@@ -87,17 +87,17 @@ Public Class eWebWindowF
         eWOpenWebSite(e.Item.Tag)
     End Sub
     Public Sub eWOpenWebSite(ByVal eWString As String)
-        Dim eWWebWindowTabPage As New eWebWindow.eWebBrowser.eWebWindowControl
+        Dim eWWebWindowControl As New eWebWindow.eWebBrowser.eWebWindowControl
         Dim eWPageVPage As New RadPageViewPage
-        eWWebWindowTabPage.Parent = eWTabControl.Pages.Last
-        eWWebWindowTabPage.Visible = True
+        eWWebWindowControl.Parent = eWTabControl.Pages.Last
+        eWWebWindowControl.Visible = True
 
         ' "Open In New Window"
-        AddHandler eWWebWindowTabPage.eWOpenInNewWindowCM.Click, AddressOf eWOpenInNewWindow
+        AddHandler eWWebWindowControl.eWOpenInNewWindowCM.Click, AddressOf eWOpenInNewWindow
 
-        eWPageVPage.Controls.Add(eWWebWindowTabPage)
+        eWPageVPage.Controls.Add(eWWebWindowControl)
         eWPageVPage.ItemSize = New Size(150, 30)
-        eWWebWindowTabPage.Dock = DockStyle.Fill
+        eWWebWindowControl.Dock = DockStyle.Fill
 
         eWTabControl.Pages.Add(eWPageVPage)
         eWTabControl.SelectedPage = eWPageVPage
@@ -107,11 +107,11 @@ Public Class eWebWindowF
         If eWString = "FreshPage" Then
             eWPageVPage.Text = "New Page"
             eWPageVPage.Image = eWHomePage.Image
-            eWWebWindowTabPage.eWGoogleSearch.SelectAll()
-            eWWebWindowTabPage.eWGoogleSearch.Focus()
+            eWWebWindowControl.eWGoogleSearch.SelectAll()
+            eWWebWindowControl.eWGoogleSearch.Focus()
         Else
-            eWWebWindowTabPage.eWGoogleSearch.Visible = False
-            eWWebWindowTabPage.eWebWindow.Navigate(eWString)
+            eWWebWindowControl.eWGoogleSearch.Visible = False
+            eWWebWindowControl.eWebWindow.Navigate(eWString)
             eWPageVPage.Text = eWTruncateString(eWString, 25) & "..."
             If eWFavicon(eWString) IsNot Nothing Then
                 eWPageVPage.Image = eWFavicon(eWString).ToBitmap
