@@ -27,7 +27,7 @@ Public Class eWebWindowTests
         Return form
     End Function
 
-    ' Answers the coming modal boxes in turn: each step names the button to click, optionally "Input=text;Button".
+    ' Answers the coming modal boxes in turn: each step names the button to click, optionally "text|Button" to type text into the input box first.
     Private Shared Function Answer(ParamArray steps As String()) As List(Of String)
         Dim shown As New List(Of String), queue As New Queue(Of String)(steps)
         Dim eTimer As New Timer With {.Interval = 100}
