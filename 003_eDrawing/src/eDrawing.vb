@@ -9,7 +9,7 @@ Public Class eDrawing
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub eDrawing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         eDrawingGlobalsInitialisation()
         Me.SuspendLayout()
         eDrawingDefaultProgramDir = My.Application.Info.DirectoryPath
@@ -46,11 +46,11 @@ Public Class eDrawing
         eAboutDlg.ShowDialog(Me)
         Me.Enabled = True
     End Sub
-    Private Sub eAboutB_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDAboutB.Click
+    Private Sub eDAboutB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDAboutB.Click
         Dim eAboutDlg As New dalsaTra.dalsaTraAbout()
         eAboutDlg.ShowDialog()
     End Sub
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDrawing_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Me.Controls.Remove(eDDrawingPad)
         eDDrawingPad.Dispose()
     End Sub
