@@ -291,7 +291,7 @@ Partial Public Class eDrawingPad
         DrwNew(eDBDraw, "", eDBWind)
         PropPutBool(eDBDraw, 3005, 0)                                        'Mark Document As Unmodified
     End Sub
-    'Open Draing
+    'Open Drawing
     Private Sub eDKMOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmOpen.Click
         If (Me.Tag = "*") Then                                   'Mark Document As Modified
             If (eDrawingMsgBox(eDrawingErrorMsgHeader(4), "Drawing Is Modified. Save???",
@@ -356,7 +356,7 @@ Partial Public Class eDrawingPad
         WndExeCommand(eDBWind, 503, 0)
     End Sub
     'Block
-    Private Sub eDKmBlock_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmBlock.Click
+    Private Sub eDKmBlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmBlock.Click
         WndExeCommand(eDBWind, 509, 0)
     End Sub
     'Text Style
@@ -383,7 +383,7 @@ Partial Public Class eDrawingPad
     Private Sub eDKmDrgParameter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmDrgParameter.Click
         WndExeCommand(eDBWind, 522, 0)
     End Sub
-#Region "Drwaing Viwe"
+#Region "Drawing View"
     'ReDraw the Drawings..
     Private Sub eDKMReDraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmReDraw.Click
         WndRedraw(eDBWind)
@@ -417,10 +417,10 @@ Partial Public Class eDrawingPad
     End Sub
 #End Region
 #Region "Dimension"
-    Private Sub eDKMDimStyle_Click_1(sender As Object, e As System.EventArgs) Handles eDKmDimStyle.Click
+    Private Sub eDKMDimStyle_Click(sender As Object, e As System.EventArgs) Handles eDKmDimStyle.Click
         WndExeCommand(eDBWind, 512, 0)
     End Sub
-    Private Sub eDKMDimStyle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmDimLinear.Click
+    Private Sub eDKMDimLinear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmDimLinear.Click
         WndExeCommand(eDBWind, 221, 0)           'NewDimension
     End Sub
     Private Sub eDKMDimAlign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmDimAlign.Click
@@ -637,13 +637,13 @@ Partial Public Class eDrawingPad
     Private Sub eDKMText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmText.Click
         eDmTextCM.Show()
     End Sub
-    Private Sub SingleRowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SingleRowTM.Click
+    Private Sub SingleRowTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SingleRowTM.Click
         WndExeCommand(eDBWind, 212, 0)
     End Sub
-    Private Sub MultiRowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiRowTM.Click
+    Private Sub MultiRowTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiRowTM.Click
         WndExeCommand(eDBWind, 215, 0)
     End Sub
-    Private Sub ArchedTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArchedTextTM.Click
+    Private Sub ArchedTextTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArchedTextTM.Click
         WndExeCommand(eDBWind, 214, 0)
     End Sub
     Private Sub eDKMArc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmArc.Click
