@@ -30,7 +30,7 @@ Partial Class eDrawingPad
     Friend WithEvents eDKmSPline As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Friend WithEvents eDKmPolygon As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Friend WithEvents eDKmPLine As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
-    Friend WithEvents eDKmRad As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents eDKmRay As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Friend WithEvents eDKmXLine As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Friend WithEvents eDKmLine As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Private WithEvents eDPanelDRGPAD As DevComponents.DotNetBar.PanelEx

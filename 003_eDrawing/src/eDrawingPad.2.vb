@@ -49,7 +49,7 @@ Partial Public Class eDrawingPad
         Me.eDKmSPline = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.eDKmPolygon = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.eDKmPLine = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
-        Me.eDKmRad = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
+        Me.eDKmRay = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.eDKmXLine = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.eDKmLine = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.eDKmArea = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
@@ -284,7 +284,7 @@ Partial Public Class eDrawingPad
         'eDKBarLeft
         '
         Me.eDKBarLeft.AllowButtonSpecToolTips = True
-        Me.eDKBarLeft.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.eDKmHatch, Me.eDKmText, Me.eDKmPoint, Me.eDKmEllipse, Me.eDKmCircle, Me.eDKmArc, Me.eDKmRectangle, Me.eDKmSPline, Me.eDKmPolygon, Me.eDKmPLine, Me.eDKmRad, Me.eDKmXLine, Me.eDKmLine})
+        Me.eDKBarLeft.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.eDKmHatch, Me.eDKmText, Me.eDKmPoint, Me.eDKmEllipse, Me.eDKmCircle, Me.eDKmArc, Me.eDKmRectangle, Me.eDKmSPline, Me.eDKmPolygon, Me.eDKmPLine, Me.eDKmRay, Me.eDKmXLine, Me.eDKmLine})
         Me.eDKBarLeft.Dock = System.Windows.Forms.DockStyle.Left
         Me.eDKBarLeft.Location = New System.Drawing.Point(0, 28)
         Me.eDKBarLeft.Name = "eDKBarLeft"
@@ -574,16 +574,16 @@ Partial Public Class eDrawingPad
         Me.eDKmPLine.ToolTipTitle = "dradaRio - PanelGA"
         Me.eDKmPLine.UniqueName = "3DED8A2C1B12472D308130E5DFCE1E2E"
         '
-        'eDKmRad
+        'eDKmRay
         '
-        Me.eDKmRad.Edge = ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign.Near
-        Me.eDKmRad.Image = CType(resources.GetObject("eDKmRad.Image"), System.Drawing.Image)
-        Me.eDKmRad.Orientation = ComponentFactory.Krypton.Toolkit.PaletteButtonOrientation.FixedTop
-        Me.eDKmRad.ToolTipBody = "Ray"
-        Me.eDKmRad.ToolTipImage = CType(resources.GetObject("eDKmRad.ToolTipImage"), System.Drawing.Image)
-        Me.eDKmRad.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
-        Me.eDKmRad.ToolTipTitle = "dradaRio - PanelGA"
-        Me.eDKmRad.UniqueName = "3EDE73E40C964F4CACB264029842047C"
+        Me.eDKmRay.Edge = ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign.Near
+        Me.eDKmRay.Image = CType(resources.GetObject("eDKmRay.Image"), System.Drawing.Image)
+        Me.eDKmRay.Orientation = ComponentFactory.Krypton.Toolkit.PaletteButtonOrientation.FixedTop
+        Me.eDKmRay.ToolTipBody = "Ray"
+        Me.eDKmRay.ToolTipImage = CType(resources.GetObject("eDKmRay.ToolTipImage"), System.Drawing.Image)
+        Me.eDKmRay.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
+        Me.eDKmRay.ToolTipTitle = "dradaRio - PanelGA"
+        Me.eDKmRay.UniqueName = "3EDE73E40C964F4CACB264029842047C"
         '
         'eDKmXLine
         '

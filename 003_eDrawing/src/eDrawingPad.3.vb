@@ -544,7 +544,7 @@ Partial Public Class eDrawingPad
         ' command with 4.
         WndExeCommand(eDBWind, 203, 3)                           'XLine
     End Sub
-    Private Sub eDKMRay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmRad.Click
+    Private Sub eDKMRay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmRay.Click
         WndExeCommand(eDBWind, 203, 4)                          'Ray
     End Sub
     Private Sub eDKMPLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKmPLine.Click

@@ -24,7 +24,7 @@ Public Class eDrawingPadTests
     Public Sub ToolButtonsGiveTheWindowTheirCommand()
         Dim pad = PadOf(StartMain())
         Dim expected = New Dictionary(Of ButtonSpec, Integer()) From {
-            {pad.eDKmLine, {202, 0}}, {pad.eDKmXLine, {203, 3}}, {pad.eDKmRad, {203, 4}}, {pad.eDKmHatch, {233, 0}},
+            {pad.eDKmLine, {202, 0}}, {pad.eDKmXLine, {203, 3}}, {pad.eDKmRay, {203, 4}}, {pad.eDKmHatch, {233, 0}},
             {pad.eDKmMove, {308, 0}}, {pad.eDKmFillet, {326, 0}},
             {pad.eDKmDimLinear, {221, 0}}, {pad.eDKmDimStyle, {512, 0}},
             {pad.eDKmArea, {112, 0}}, {pad.eDKmDistance, {111, 0}},
