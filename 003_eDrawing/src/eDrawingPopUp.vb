@@ -1,6 +1,6 @@
 Public Class eDrawingPopUp
 
-    Dim eDFocusedFlag As Boolean = True
+    Dim eDLostFocusFlag As Boolean = True
 
     Private Sub eDPopUpF_Leave(sender As Object, e As System.EventArgs) Handles Me.Leave
         Me.Close()
@@ -16,7 +16,7 @@ Public Class eDrawingPopUp
     ''' </summary>
     Private Sub Me_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         'Handle ESCAPE
-        If e.KeyChar = Chr(27) Then
+        If e.KeyChar = Chr(Keys.Escape) Then
             Me.Close()
         End If
     End Sub
@@ -59,31 +59,31 @@ Public Class eDrawingPopUp
     Private Sub eDPopUpF_Deactivate(sender As Object, e As System.EventArgs) Handles Me.Deactivate
         ' Reset on every deactivation; otherwise a False left over from an earlier check would
         ' keep the form open for good.
-        eDFocusedFlag = True
-        eDPopulateChildControls(Me)
+        eDLostFocusFlag = True
+        eDCheckChildFocus(Me)
 
         'If no focus then it must have lost focus on this form to get deactivated, so close it
-        If eDFocusedFlag Then
+        If eDLostFocusFlag Then
             Me.Close()
         End If
     End Sub
 
-    Private Sub eDPopulateChildControls(ByVal eDControl As Windows.Forms.Control)
-        'Loop throuch each child control of the passed control
+    Private Sub eDCheckChildFocus(ByVal eDControl As Windows.Forms.Control)
+        'Loop through each child control of the passed control
         For Each eDChildControl As Windows.Forms.Control In eDControl.Controls
             'Check if any control in this form has the user focus (could be any of the textboxes, buttons, grids or dropdowns)
             If eDChildControl.Focused Then
                 'Focus is on at least one control inside this form, so no need to check for any more controls
-                eDFocusedFlag = False
+                eDLostFocusFlag = False
                 'Exit this function
                 Exit Sub
             End If
         Next
 
-        'Loop throuch each child control of the passed control to check their child controls too
+        'Loop through each child control of the passed control to check their child controls too
         For Each eDChildControl As Windows.Forms.Control In eDControl.Controls
             'Check child controls of this child
-            eDPopulateChildControls(eDChildControl)
+            eDCheckChildFocus(eDChildControl)
         Next
     End Sub
 End Class
