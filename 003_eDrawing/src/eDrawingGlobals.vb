@@ -66,7 +66,7 @@ Module eDrawingGlobals
 
     '   eDrawing MDB DataTable
     Public eDrawingPanelCubicleTable As New DataTable
-    Public eDrawingPanelCubicalTableLoaded As Boolean = False
+    Public eDrawingPanelCubicleTableLoaded As Boolean = False
 
     '   eDrawing Project Info
     Public eDrawingProjectName As String = "New Project"
@@ -320,7 +320,7 @@ Module eDrawingGlobals
     ''' user holding the file, so callers must test for Nothing.
     ''' </summary>
     Public Sub eDrawingDataSetRead(ByVal eDProjectConnection As OleDb.OleDbConnection, ByVal eDFileName As String, ByRef eDDataSet As DataSet, ByVal eDProcessBar As Boolean)
-        Dim eDNoneTable As DataTable = Nothing
+        Dim eDSchemaTable As DataTable = Nothing
         Dim eDDataAdapter As New OleDbDataAdapter
         Dim eDRestrict(3) As String
         Dim eDTableNo As Integer
@@ -330,14 +330,14 @@ Module eDrawingGlobals
             ' ordinary tables.
             eDRestrict(3) = "Table"
             eDProjectConnection.Open()
-            eDNoneTable = eDProjectConnection.GetSchema("Tables", eDRestrict)
+            eDSchemaTable = eDProjectConnection.GetSchema("Tables", eDRestrict)
             eDProjectConnection.Close()
-            For eDTableNo = 0 To eDNoneTable.Rows.Count - 1
+            For eDTableNo = 0 To eDSchemaTable.Rows.Count - 1
                 ' Column 2 of the Tables schema row is TABLE_NAME. Fill opens and closes the
                 ' connection itself for each table.
-                eDDataAdapter = New OleDbDataAdapter("SELECT * FROM [" & eDNoneTable.Rows(eDTableNo)(2).ToString & "]", eDProjectConnection)
+                eDDataAdapter = New OleDbDataAdapter("SELECT * FROM [" & eDSchemaTable.Rows(eDTableNo)(2).ToString & "]", eDProjectConnection)
                 If eDDataAdapter IsNot Nothing Then
-                    eDDataAdapter.Fill(eDDataSet, eDNoneTable.Rows(eDTableNo)(2).ToString)
+                    eDDataAdapter.Fill(eDDataSet, eDSchemaTable.Rows(eDTableNo)(2).ToString)
                 End If
             Next
 
@@ -443,7 +443,7 @@ Module eDrawingGlobals
     ''' </summary>
     Public Function eDrawingCreateReportFile(eDReportXLS As String, eDNewReportName As String) As Boolean
         '   Create a New Report Excel File With Name "eDNewReportName" (Whole Path) FROM Embedded Resource "eDReportXLS"
-        Dim eDCornerBuffer() As Byte
+        Dim eDReportBuffer() As Byte
         Try
             eDrawingReportStream = Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(eDReportXLS)
             If eDrawingReportStream Is Nothing Then
@@ -454,9 +454,9 @@ Module eDrawingGlobals
             Using eDFileStream As Stream = eDrawingReportStream
                 ' ReDim takes the upper bound, so Length − 1 gives exactly Length bytes; a
                 ' 2048-byte resource fills indexes 0 to 2047.
-                ReDim eDCornerBuffer(eDrawingReportStream.Length - 1)
-                eDrawingReportStream.Read(eDCornerBuffer, 0, eDCornerBuffer.Length)
-                File.WriteAllBytes(eDNewReportName, eDCornerBuffer)
+                ReDim eDReportBuffer(eDrawingReportStream.Length - 1)
+                eDrawingReportStream.Read(eDReportBuffer, 0, eDReportBuffer.Length)
+                File.WriteAllBytes(eDNewReportName, eDReportBuffer)
             End Using
             Return True
         Catch ex As Exception
@@ -544,7 +544,7 @@ Module eDrawingGlobals
     Public Function eDrawingACVoltageDrop(eDOperatingVoltage As Double, eDCurrent As Double, eDResistance As Double, eDCOSPHI As Double, eDReactance As Double, eDPhase As Double) As Double
         ' ADD IN QUADRATURE RESISTANCE AND REACTANCE DROP
         Dim V1, V2, V3, VP, VQ, Voltage_drop As Double
-        Dim SINPHI, CosSquare, DiffSquare As Double
+        Dim SINPHI, DiffSquare As Double
 
         SINPHI = Sqrt(1 - eDCOSPHI * eDCOSPHI)
 
@@ -553,9 +553,9 @@ Module eDrawingGlobals
         V3 = eDCurrent * eDReactance * eDCOSPHI
         VP = eDCurrent * eDResistance * SINPHI
 
-        CosSquare = eDOperatingVoltage ^ 2 - (V3 - VP) ^ 2
+        DiffSquare = eDOperatingVoltage ^ 2 - (V3 - VP) ^ 2
         VQ = eDOperatingVoltage + V1 + V2
-        Voltage_drop = VQ - Sqrt(CosSquare)
+        Voltage_drop = VQ - Sqrt(DiffSquare)
 
         If eDPhase = 3 Then
             Return Voltage_drop * Sqrt(eDPhase)
@@ -740,33 +740,33 @@ Module eDrawingGlobals
     ''' default value, or "" when the key is missing or its default value is empty or absent.
     ''' </summary>
     Public Function eDrawingFileExtensionRegistryCheck(eDfileExtension As String) As String
-        Dim eDFileExtensionT As String = ""
+        Dim eDFileTypeT As String = ""
 
-        Dim eDAcsSubKey As String
+        Dim eDSubKeyName As String
         Dim eDSubKeyNames As String()
 
         eDSubKeyNames = Registry.ClassesRoot.GetSubKeyNames
 
-        For Each eDAcsSubKey In eDSubKeyNames
+        For Each eDSubKeyName In eDSubKeyNames
 
-            If String.IsNullOrEmpty(eDAcsSubKey) Then Continue For
-            If eDAcsSubKey.CompareTo("." & eDfileExtension) = 0 Then
-                If Not (Registry.ClassesRoot.OpenSubKey(eDAcsSubKey).GetValue("", "").ToString.Length = 0) Then
-                    If eDFileExtensionT.Length = 0 Then
+            If String.IsNullOrEmpty(eDSubKeyName) Then Continue For
+            If eDSubKeyName.CompareTo("." & eDfileExtension) = 0 Then
+                If Not (Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("", "").ToString.Length = 0) Then
+                    If eDFileTypeT.Length = 0 Then
 
-                        eDFileExtensionT = Registry.ClassesRoot.OpenSubKey(eDAcsSubKey).GetValue("").ToString
+                        eDFileTypeT = Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString
 
-                        eDfileExtension = eDFileExtensionT
-                        Return eDFileExtensionT
-                    ElseIf (Registry.ClassesRoot.OpenSubKey(eDAcsSubKey).GetValue("").ToString.Length = 0) Then
-                        eDFileExtensionT = Registry.ClassesRoot.OpenSubKey(eDAcsSubKey).GetValue("").ToString
+                        eDfileExtension = eDFileTypeT
+                        Return eDFileTypeT
+                    ElseIf (Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString.Length = 0) Then
+                        eDFileTypeT = Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString
                     End If
 
                 End If
                 Exit For
             End If
         Next
-        Return eDFileExtensionT
+        Return eDFileTypeT
     End Function
 
     ''' <summary>
@@ -775,28 +775,28 @@ Module eDrawingGlobals
     ''' </summary>
     Public Function eDrawingFileExtensionRegister() As Boolean
         Try
-            Dim eDApplicationFIle As FileInfo
+            Dim eDApplicationFile As FileInfo
             Dim eDIconFile As FileInfo
             Const eDFileExtension As String = ".eDTool"
             Dim eDFileType As String = "eDrawing Project Tools"
 
             eDIconFile = Nothing
             '   File finder.
-            eDApplicationFIle = New FileInfo(eDrawingDefaultProgramDir & "\" & "eDrawing.exe")
+            eDApplicationFile = New FileInfo(eDrawingDefaultProgramDir & "\" & "eDrawing.exe")
             eDIconFile = New FileInfo(eDrawingDefaultProgramDir & "\" & "eDrawing.exe")
             '   Verify that application and icon exist.
             If Not eDIconFile.Exists Then
                 Throw New ArgumentException("Icon file does not exist", "iconPath")
             End If
 
-            If Not eDApplicationFIle.Exists Then
+            If Not eDApplicationFile.Exists Then
                 Throw New ArgumentException(eDrawingDefaultProgramDir & "\" & "eDrawing.exe", "applicationFile")
             End If
 
             '   Create the file-association for the project extension.
             My.Computer.Registry.ClassesRoot.CreateSubKey(eDFileExtension).SetValue("", "eDrawing Project Tools", RegistryValueKind.String)
             '   Create file-open command.
-            My.Computer.Registry.ClassesRoot.CreateSubKey("eDrawing Project Tools" + "\shell\open\command").SetValue("", eDApplicationFIle.FullName & " ""%l"" ", RegistryValueKind.String)
+            My.Computer.Registry.ClassesRoot.CreateSubKey("eDrawing Project Tools" + "\shell\open\command").SetValue("", eDApplicationFile.FullName & " ""%l"" ", RegistryValueKind.String)
             '   (Optional) Create a description for the file type.
             My.Computer.Registry.ClassesRoot.CreateSubKey("eDrawing Project Tools").SetValue("", eDFileType)
             '   Assign icon to file type.
