@@ -219,7 +219,7 @@ Module eDrawingGlobals
                     ' The filter is a description|pattern pair, so eDFileExtensionT must be a
                     ' pattern such as *.ext.
                     .Filter = "eDrawing Project Files|" & eDFileExtensionT
-                    If .ShowDialog(DirectCast(My.Forms.eDrawing, IWin32Window)) = DialogResult.OK Then
+                    If .ShowDialog(My.Forms.eDrawing) = DialogResult.OK Then
                         My.Forms.eDrawing.eDOpenDlg.Tag = My.Forms.eDrawing.eDOpenDlg.FileName
                     Else
                         My.Forms.eDrawing.eDOpenDlg.Tag = ""
@@ -233,7 +233,7 @@ Module eDrawingGlobals
                     .ShowHelp = False
                     .Filter = "eDrawing Project Files|" & eDFileExtensionT
 
-                    If .ShowDialog(DirectCast(My.Forms.eDrawing, IWin32Window)) = DialogResult.OK Then
+                    If .ShowDialog(My.Forms.eDrawing) = DialogResult.OK Then
                         My.Forms.eDrawing.eDOpenDlg.Tag = My.Forms.eDrawing.eDSaveDlg.FileName
                     Else
                         My.Forms.eDrawing.eDOpenDlg.Tag = ""
@@ -247,7 +247,7 @@ Module eDrawingGlobals
                     .ShowHelp = False
                     .Filter = "eDrawing PanelGA Drawing Files|" & eDFileExtensionT
 
-                    If .ShowDialog(DirectCast(My.Forms.eDrawing, IWin32Window)) = DialogResult.OK Then
+                    If .ShowDialog(My.Forms.eDrawing) = DialogResult.OK Then
                         My.Forms.eDrawing.eDOpenDlg.Tag = My.Forms.eDrawing.eDSaveDlg.FileName
                     Else
                         My.Forms.eDrawing.eDOpenDlg.Tag = ""
@@ -355,9 +355,7 @@ Module eDrawingGlobals
     ''' </summary>
     Public Function eDrawingGetDistinctTableColumnData(eDCombo As Controls.ComboBoxEx, eDDataTable As DataTable, eDColumnName As String) As Boolean
         ' Get Distinct Values
-        Dim eDDistinctValue() As String = {eDColumnName}
-
-        Dim eDDistinctDataTable As DataTable = eDDataTable.DefaultView.ToTable(True, eDDistinctValue)
+        Dim eDDistinctDataTable As DataTable = eDDataTable.DefaultView.ToTable(True, eDColumnName)
         eDDistinctDataTable.AsEnumerable.Where(Function(eDRows) eDRows.ItemArray.All(Function(eDColumn) eDColumn Is Nothing Or eDColumn Is DBNull.Value Or eDColumn.Equals(""))).ToList.ForEach(Sub(eDRow) eDRow.Delete())
         eDDistinctDataTable.AcceptChanges()
         If eDDistinctDataTable.Rows.Count > 0 Then
@@ -644,12 +642,10 @@ Module eDrawingGlobals
     ''' </summary>
     Public Function eDrawingPopulateChildControlList(eDFormControl As Windows.Forms.Control) As List(Of Windows.Forms.Control)
         Dim eDAllControlList As New List(Of Windows.Forms.Control)
-        Dim eDChildControlList As List(Of Windows.Forms.Control)
         Dim eDControl As Windows.Forms.Control
         For Each eDControl In eDFormControl.Controls
             eDAllControlList.Add(eDControl)
-            eDChildControlList = eDrawingPopulateChildControlList(eDControl)
-            eDAllControlList.AddRange(eDChildControlList)
+            eDAllControlList.AddRange(eDrawingPopulateChildControlList(eDControl))
         Next
         Return eDAllControlList
     End Function
