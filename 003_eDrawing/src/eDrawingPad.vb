@@ -42,8 +42,8 @@ Partial Public Class eDrawingPad
 #Region "eDrawingPad: Initialize"
     ''' <summary>
     ''' These fields are Public, so code outside the control can read and replace them at any time.
-    ''' Nothing shown here ever assigns them, so the IntPtr fields start as IntPtr.Zero and eDBhCmd
-    ''' starts at 0.
+    ''' The IntPtr fields start as IntPtr.Zero until eDCreateDRGPAD sets the window, drawing and
+    ''' props on Load; eDBhCmd starts at 0.
     ''' </summary>
     Public eDBWind As IntPtr, eDBDraw As IntPtr, eDBBlock As IntPtr, eDBProp As IntPtr, eDBhCmd As Integer
     Private eDBCheck As Boolean, eDBEvent As F_LCEVENT
@@ -55,9 +55,9 @@ Partial Public Class eDrawingPad
     ''' <summary>
     ''' The MemoryStream is created by a field initializer. In Visual Basic this runs before the
     ''' constructor body, so the stream exists before InitializeComponent. eDBCodeString and
-    ''' eDBCommandSesc start as Nothing, not as empty strings.
+    ''' eDBCommandDesc start as Nothing, not as empty strings.
     ''' </summary>
-    Private eDBKDockableNavigatorWidth As IntPtr, eDBMemoryStream As MemoryStream = New MemoryStream, eDBCodeString As String, eDBCommandSesc As String
+    Private eDBKDockableNavigatorWidth As IntPtr, eDBMemoryStream As MemoryStream = New MemoryStream, eDBCodeString As String, eDBCommandDesc As String
     ''' <summary>
     ''' The array stays Nothing until something assigns it. Code that reads its Length must handle
     ''' Nothing first.
