@@ -2,7 +2,7 @@ Public Class eDrawingPopUp
 
     Dim eDLostFocusFlag As Boolean = True
 
-    Private Sub eDPopUpF_Leave(sender As Object, e As System.EventArgs) Handles Me.Leave
+    Private Sub Me_Leave(sender As Object, e As System.EventArgs) Handles Me.Leave
         Me.Close()
     End Sub
 
@@ -56,7 +56,7 @@ Public Class eDrawingPopUp
         Me.Close()
     End Sub
 
-    Private Sub eDPopUpF_Deactivate(sender As Object, e As System.EventArgs) Handles Me.Deactivate
+    Private Sub Me_Deactivate(sender As Object, e As System.EventArgs) Handles Me.Deactivate
         ' Reset on every deactivation; otherwise a False left over from an earlier check would
         ' keep the form open for good.
         eDLostFocusFlag = True
