@@ -306,13 +306,13 @@ namespace ePDF
 
 		public ePDF()
 		{
-			base.Load += eDWelcomeF_Load;
+			base.Load += ePDF_Load;
 			base.HelpButtonClicked += myBase_HelpButtonClicked;
 			InitializeComponent();
 			Font = new Font("Tahoma", 9f, FontStyle.Regular, GraphicsUnit.Point, 0);
 		}
 
-		private void eDWelcomeF_Load(object sender, EventArgs e)
+		private void ePDF_Load(object sender, EventArgs e)
 		{
 			Width = Screen.PrimaryScreen.Bounds.Width - 10;
 			Height = Screen.PrimaryScreen.Bounds.Height - 10;
