@@ -131,8 +131,7 @@ namespace ePDF
 			ePRotate270.Name = "ePRotate270";
 			ePRotate270.Size = new Size(152, 22);
 			ePRotate270.Text = "Rotate (270)";
-			SizeF autoScaleDimensions = new SizeF(6f, 13f);
-			base.AutoScaleDimensions = autoScaleDimensions;
+			base.AutoScaleDimensions = new SizeF(6f, 13f);
 			base.AutoScaleMode = AutoScaleMode.Font;
 			ClientSize = new Size(800, 450);
 			base.Controls.Add(ePDFViewer);
@@ -348,8 +347,7 @@ namespace ePDF
 
 		private void myBase_HelpButtonClicked(object sender, CancelEventArgs e)
 		{
-			dalsaTraAbout CommonMessageBox = new dalsaTraAbout();
-			CommonMessageBox.ShowDialog(this);
+			new dalsaTraAbout().ShowDialog(this);
 			Enabled = true;
 		}
 

@@ -41,7 +41,7 @@ namespace ePDF.My
 		[DebuggerStepThrough]
 		protected override void OnCreateMainForm()
 		{
-			base.MainForm = (Form)MyProject.Forms.ePDF;
+			base.MainForm = MyProject.Forms.ePDF;
 		}
 	}
 }
