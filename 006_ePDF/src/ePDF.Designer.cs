@@ -321,19 +321,7 @@ namespace ePDF
 			{
                 this.Tag = MyProject.Application.CommandLineArgs[0];
                 this.Text = "ePDF By dalsaTra - " + System.IO.Path.GetFileNameWithoutExtension(System.Convert.ToString(this.Tag));
-                object[] arguments = new object[]
-				{
-					RuntimeHelpers.GetObjectValue(this.Tag)
-				};
-                bool[] copyBack = new bool[]
-				{
-					true
-				};
-                NewLateBinding.LateCall(this.ePDFViewer, null, "LoadDocument", arguments, null, null, copyBack, true);
-                if (copyBack[0])
-                {
-                    this.Tag = RuntimeHelpers.GetObjectValue(arguments[0]);
-                }
+                this.ePDFViewer.LoadDocument(System.Convert.ToString(this.Tag));
 			}
 			else
 			{
