@@ -113,7 +113,7 @@ Partial Public Class ePContacts
         ' or "-" (45) is discarded.
         If Asc(e.KeyChar) <> 8 Then If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then e.Handled = True
     End Sub
-    Private Sub eP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ePShowFullDataGridB.Click
+    Private Sub ePShowFullDataGridB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ePShowFullDataGridB.Click
         If ePSplitContainer.Panel2Collapsed = False Then
             ' While the details panel is collapsed, the button shows Collapse.ico, and the grid
             ' and its panel fill the freed space.

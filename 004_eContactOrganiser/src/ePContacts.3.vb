@@ -56,10 +56,7 @@ Partial Public Class ePContacts
     End Sub
 
 
-    ''' <summary>
-    ''' Despite its name, this handles the address box's button click, the same as Email1T.
-    ''' </summary>
-    Private Sub Email2T_TextChanged(sender As Object, e As EventArgs) Handles Email2T.ButtonCustomClick
+    Private Sub Email2T_ButtonCustomClick(sender As Object, e As EventArgs) Handles Email2T.ButtonCustomClick
 
         If Email2T.Text = "" Then Exit Sub
         Dim ePOutlookApp As Object

@@ -98,7 +98,7 @@ Partial Public Class ePContacts
     Private Sub ProductsTT_ButtonCustomClick(sender As Object, e As System.EventArgs) Handles ProductsTT.ButtonCustomClick
         eCOProductsFlyOut.Show()
     End Sub
-    Private Sub eDBankStageFlyPanelCloseB_Click(sender As Object, e As System.EventArgs) Handles ePProductsFlyPanelCloseB.Click
+    Private Sub ePProductsFlyPanelCloseB_Click(sender As Object, e As System.EventArgs) Handles ePProductsFlyPanelCloseB.Click
         eCOProductsFlyOut.Close()
     End Sub
 
