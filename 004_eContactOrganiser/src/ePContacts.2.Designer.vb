@@ -52,7 +52,7 @@ Partial Class ePContacts
     Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
     Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
     Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
-    Friend WithEvents eCOBaloonTip As DevComponents.DotNetBar.BalloonTip
+    Friend WithEvents eCOBalloonTip As DevComponents.DotNetBar.BalloonTip
     Friend WithEvents ItemContainer3 As DevComponents.DotNetBar.ItemContainer
     Friend WithEvents CompanyTT As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents CountryTT As DevComponents.DotNetBar.Controls.ComboBoxEx

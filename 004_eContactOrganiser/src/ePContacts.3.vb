@@ -74,7 +74,7 @@ Partial Public Class ePContacts
 
     Private Sub GeneralTextChanged_(sender As Object, e As EventArgs) Handles Email1T.TextChanged, NameT.TextChanged, Mobile1T.TextChanged
         ' Typing in any of these three boxes removes the balloon tip.
-        eCOBaloonTip.Dispose()
+        eCOBalloonTip.Dispose()
     End Sub
 
     Private Sub ePPhotoT_ButtonCustom2Click(sender As Object, e As EventArgs) Handles ePPhotoT.ButtonCustom2Click

@@ -122,7 +122,7 @@ Partial Class ePContacts
         Me.ItemContainer1 = New DevComponents.DotNetBar.ItemContainer()
         Me.eCOPrintBB = New DevComponents.DotNetBar.ButtonItem()
         Me.eCOPrintPreviewBB = New DevComponents.DotNetBar.ButtonItem()
-        Me.eCOBaloonTip = New DevComponents.DotNetBar.BalloonTip()
+        Me.eCOBalloonTip = New DevComponents.DotNetBar.BalloonTip()
         Me.eCOSaveDocument = New System.Windows.Forms.SaveFileDialog()
         Me.eCOPageSetupDlg = New System.Windows.Forms.PageSetupDialog()
         Me.eCOStyleManager = New DevComponents.DotNetBar.StyleManager(Me.components)
