@@ -181,15 +181,15 @@ Partial Public Class ePContacts
         ' Selecting replaces the earlier list. Only rows currently in the grid are read, so while
         ' a search is active, ticked items hidden by it are left out.
         ProductsT.Text = ""
-        Dim eDProductsDGV As DataGridViewRow
-        For Each eDProductsDGV In ProductsDGV.Rows
+        Dim eDProductsRow As DataGridViewRow
+        For Each eDProductsRow In ProductsDGV.Rows
             ' The DBNull test comes first because a check cell that was never touched holds no
             ' Boolean. AndAlso stops before the value is converted.
-            If Not IsDBNull(eDProductsDGV.Cells("SelectProducts").Value) AndAlso eDProductsDGV.Cells("SelectProducts").Value Then
+            If Not IsDBNull(eDProductsRow.Cells("SelectProducts").Value) AndAlso eDProductsRow.Cells("SelectProducts").Value Then
                 If (ProductsT.Text.Length = 0) Then
-                    ProductsT.Text = eDProductsDGV.Cells("Products").Value
+                    ProductsT.Text = eDProductsRow.Cells("Products").Value
                 Else
-                    ProductsT.Text = ProductsT.Text & vbNewLine & eDProductsDGV.Cells("Products").Value
+                    ProductsT.Text = ProductsT.Text & vbNewLine & eDProductsRow.Cells("Products").Value
                 End If
             End If
         Next
@@ -198,13 +198,13 @@ Partial Public Class ePContacts
 
     Private Sub ePBrandsFlyPanelSelectB_Click(sender As System.Object, e As System.EventArgs) Handles ePBrandsFlyPanelSelectB.Click
         BrandsT.Text = ""
-        Dim eDBrandsDGV As DataGridViewRow
-        For Each eDBrandsDGV In BrandsDGV.Rows
-            If Not IsDBNull(eDBrandsDGV.Cells("SelectBrands").Value) AndAlso eDBrandsDGV.Cells("SelectBrands").Value Then
+        Dim eDBrandsRow As DataGridViewRow
+        For Each eDBrandsRow In BrandsDGV.Rows
+            If Not IsDBNull(eDBrandsRow.Cells("SelectBrands").Value) AndAlso eDBrandsRow.Cells("SelectBrands").Value Then
                 If (BrandsT.Text.Length = 0) Then
-                    BrandsT.Text = eDBrandsDGV.Cells("Brands").Value
+                    BrandsT.Text = eDBrandsRow.Cells("Brands").Value
                 Else
-                    BrandsT.Text = BrandsT.Text & vbNewLine & eDBrandsDGV.Cells("Brands").Value
+                    BrandsT.Text = BrandsT.Text & vbNewLine & eDBrandsRow.Cells("Brands").Value
                 End If
             End If
         Next
