@@ -157,7 +157,7 @@ Partial Public Class ePContacts
             ' * and % are each wrapped in brackets to match literally. For example, it's becomes
             ' it''s and 50% becomes 50[%]. The surrounding % signs match the text anywhere in the
             ' name.
-            ePDataTableView.RowFilter = "[Products] Like '%" + System.Text.RegularExpressions.Regex.Replace(ProductsTemp.Text.ToString, "[\[\]*%]", "[$0]").Replace("'", "''") + "%'"
+            ePDataTableView.RowFilter = "[Products] Like '%" + System.Text.RegularExpressions.Regex.Replace(ProductsTemp.Text, "[\[\]*%]", "[$0]").Replace("'", "''") + "%'"
             ProductsDGV.DataSource = ePDataTableView
         End If
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class ePContacts
                 ePDataFrameBrandsView.ImportRow(ePDataRowBrandsView)
             Next
             ePDataTableView = New DataView(ePDataFrameBrandsView)
-            ePDataTableView.RowFilter = "[Brands] Like '%" + System.Text.RegularExpressions.Regex.Replace(BrandsTemp.Text.ToString, "[\[\]*%]", "[$0]").Replace("'", "''") + "%'"
+            ePDataTableView.RowFilter = "[Brands] Like '%" + System.Text.RegularExpressions.Regex.Replace(BrandsTemp.Text, "[\[\]*%]", "[$0]").Replace("'", "''") + "%'"
             BrandsDGV.DataSource = ePDataTableView
         End If
     End Sub
