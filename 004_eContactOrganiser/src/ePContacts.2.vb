@@ -111,7 +111,7 @@ Partial Public Class ePContacts
     Private Sub eP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ZipT.KeyPress, Mobile2T.KeyPress, Mobile1T.KeyPress, FaxT.KeyPress, Phone1T.KeyPress, ZipTT.KeyPress
         ' Only backspace (8) and the digits 0 to 9 (48 to 57) get through; for example, "+" (43)
         ' or "-" (45) is discarded.
-        If Asc(e.KeyChar) <> 8 Then If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then e.Handled = True
+        If Asc(e.KeyChar) <> Keys.Back Then If Asc(e.KeyChar) < Keys.D0 Or Asc(e.KeyChar) > Keys.D9 Then e.Handled = True
     End Sub
     Private Sub ePShowFullDataGridB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ePShowFullDataGridB.Click
         If ePSplitContainer.Panel2Collapsed = False Then
